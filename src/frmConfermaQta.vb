@@ -89,6 +89,29 @@ Public Class frmConfermaQta
         Close()
     End Sub
     
+    ''' <summary>
+    ''' Takes the quantity (when asked) and the end from the date and the hour, minute and second
+    ''' fields. A quantity that is not a number or an end before the start keeps the dialog open.
+    ''' </summary>
+    Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not mNonChiedereQta Then
+            If Not IsNumeric(txtQuantita.Text) Then
+                MsgBox("La quantità deve essere un valore numerico", MsgBoxStyle.Exclamation, "Quantità non valida")
+                Exit Sub
+            End If
+            mQuantita = CDec(txtQuantita.Text)
+        End If
+        Dim dtaFine As Date = cmbData.Value.Date.AddHours(intOre.Value).AddMinutes(intMinuti.Value).AddSeconds(intSecondi.Value)
+        If dtaFine < mdataInizio Then
+            MsgBox("La fine non può precedere l'inizio del rapportino (" & mdataInizio & ")", MsgBoxStyle.Exclamation, "Data non valida")
+            Exit Sub
+        End If
+        mdtaFine = dtaFine
+        mChiudiRapportino = mQuantita >= mQuantitaPerChiudere
+        DialogResult = Windows.Forms.DialogResult.OK
+        Close()
+    End Sub
+
     Private Sub txtQuantita_GotFocus(sender As Object, e As System.EventArgs) Handles txtQuantita.GotFocus
         If Not mNonChiedereQta Then
             selezionaTesto()

@@ -161,6 +161,42 @@ Public Class frmMain
     cmdCambiaVisualizzazione.Text = "Tutti i Lavori"
     Call CaricaGriglia(blnNonAprireRapportini)
   End Sub
+  ''' <summary>
+  ''' Fills the grid with this terminal's jobs: those of the order line whose barcode is in
+  ''' txtCodiceRiga, else every open job (all-jobs view) or the operator's jobs with an open report.
+  ''' A barcode that finds exactly one job opens it, unless blnNonAprireRapportini is True.
+  ''' </summary>
+  Private Sub CaricaGriglia(blnNonAprireRapportini As Boolean)
+    Dim dati As Produzione.ProduzDataTable
+    Try
+      If txtCodiceRiga.Text <> "" Then
+        dati = appLavorazioni.GetDataComande2(CInt(RitornaRigaOrdineDaCodiceABarre(txtCodiceRiga.Text)), RitornaFiltriComuniFase)
+      ElseIf bTuttiIRapportini Then
+        dati = appLavorazioni.GetDataComande(RitornaFiltriComuniFase)
+      Else
+        dati = appLavorazioni.GetComandeConRapportini(RitornaFiltriComuniFase, mIDOperatore)
+      End If
+      GridEX1.DataSource = dati
+      If txtCodiceRiga.Text <> "" And dati.Count = 1 And Not blnNonAprireRapportini Then
+        Call ApriIDLavorazione(dati(0).idriga)
+      End If
+    Catch ex As Exception
+      MsgBox("Errore nel caricamento delle lavorazioni." & vbNewLine & ex.Message, MsgBoxStyle.Critical)
+    End Try
+  End Sub
+
+  Private Sub txtCodiceRiga_KeyDown(sender As Object, e As KeyEventArgs)
+    If e.KeyCode = Keys.Enter And txtCodiceRiga.Text <> "" Then
+      Call CaricaGriglia(False)
+      ' An opened and confirmed report empties the code, so only a code that found nothing is left
+      ' with an empty grid.
+      If txtCodiceRiga.Text <> "" And GridEX1.RowCount = 0 Then
+        MsgBox("Nessuna lavorazione trovata per il codice " & txtCodiceRiga.Text, MsgBoxStyle.Exclamation, "Riga non riconosciuta")
+      End If
+      txtCodiceRiga.SelectAll()
+    End If
+  End Sub
+
   Private Sub ScegliOperatore()
     Try
 
@@ -264,6 +300,47 @@ Public Class frmMain
       MsgBox("Errore nell'individuazione della riga ordine per il barcode " & strBarcode & vbNewLine & "Errore nella ricerca della riga", MsgBoxStyle.Critical, "Riga non riconosciuta")
     End Try
 
+  End Sub
+
+  ''' <summary>
+  ''' Offers the phases of this terminal that the barcode's order line lacks, up to four columns of
+  ''' four, and creates the chosen one as a copy of the line's first job, then opens it.
+  ''' </summary>
+  Private Sub CreaNuovaLavorazione(strBarcode As String)
+    Dim intRigaOrdine As Integer = CInt(RitornaRigaOrdineDaCodiceABarre(strBarcode))
+    Dim lavorazioniOrdine As Produzione.ProduzDataTable = appLavorazioni.GetDataComandeByRigaOrdine(intRigaOrdine)
+    If lavorazioniOrdine.Count = 0 Then
+      Throw New Exception("Nessuna lavorazione per la riga ordine " & intRigaOrdine)
+    End If
+
+    Dim TL As New ProduzioneTableAdapters.TerminaleLavorazioniTableAdapter
+    Dim lstMie As List(Of String) = (From riga In TL.GetData Where riga.idterminale = My.Settings.Terminale Select riga.codicelavorazione).ToList
+    Dim lstMancanti As List(Of String) = RecuperaLavorazioniMancanti(lstMie, (From riga In lavorazioniOrdine Select riga.fase).ToList)
+    If lstMancanti.Count = 0 Then
+      MsgBox("La riga ordine ha già tutte le lavorazioni di questo terminale.", MsgBoxStyle.Information, "Nessuna lavorazione da creare")
+      Exit Sub
+    End If
+
+    Dim cod(3) As List(Of String)
+    Dim des(3) As List(Of String)
+    For i = 0 To Math.Min(lstMancanti.Count, 16) - 1
+      If i Mod 4 = 0 Then
+        cod(i \ 4) = New List(Of String)
+        des(i \ 4) = New List(Of String)
+      End If
+      cod(i \ 4).Add(lstMancanti(i))
+      des(i \ 4).Add(If((From t In appTabella Where t.codice = lstMancanti(i) Select t.descrizione).FirstOrDefault, lstMancanti(i)))
+    Next
+    Dim frmScelta As New frmScegliLavorazione(cod(0), des(0), cod(1), des(1), cod(2), des(2), cod(3), des(3))
+    frmScelta.ShowDialog(Me)
+
+    Dim strFase As String = frmScelta.Lavorazione
+    If strFase = "" Then
+      MsgBox("Nessuna lavorazione scelta: nessuna lavorazione creata.", MsgBoxStyle.Information, "Nuova lavorazione")
+      Exit Sub
+    End If
+    appLavorazioni.CopiaDaEsistente(strFase, lavorazioniOrdine(0).idriga)
+    Call ApriIDLavorazione(appLavorazioni.GetDataComandeOrdineFase(strFase, intRigaOrdine)(0).idriga)
   End Sub
 
   Private Function RecuperaLavorazioniMancanti(lstMieLavorazioni As List(Of String), lstLavorazioniOrdine As List(Of String)) As List(Of String)

@@ -310,6 +310,7 @@ Public Class frmRapportino
                 'TIPO 2 = MANCATA RILAVORAZIONE
                 If CInt(Me.txtTipo.Text) = 2 Then
                     Me.Close()
+                    Exit Sub
                 End If
 
                 If Me.SalvaRapportino(True) Then
@@ -369,6 +370,22 @@ Public Class frmRapportino
 
 
     End Sub
+
+    ''' <summary>
+    ''' True when this job already has closed reports; the arguments then take their totals.
+    ''' </summary>
+    Private Function ControllaSeRilavorazione(ByRef totQta As Integer, ByRef totTempo As DateTimeOffset, ByRef totRapp As Integer, ByRef TipoAttivo As Integer) As Boolean
+        Dim taRiepilogo As New ProduzioneTableAdapters.RapportiniSuIdRigaTableAdapter
+        Dim riepilogo As RapportiniSuIdRigaRow = taRiepilogo.GetDataByIdRiga(mMiaLavorazione.RowID).FirstOrDefault
+        If riepilogo Is Nothing Then
+            Return False
+        End If
+        totQta = riepilogo.totqta
+        totTempo = DateTimeOffset.MinValue.AddSeconds(riepilogo.tempo)
+        totRapp = riepilogo.totrapportini
+        TipoAttivo = riepilogo.stato
+        Return True
+    End Function
 
     Private Function QuantitaProdotta(ByVal intIDRiga As Integer) As Decimal
         Dim decTotaleProdotto As Decimal
