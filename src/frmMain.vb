@@ -416,7 +416,9 @@ Public Class frmMain
     If lastInput > IdleTimeLimit Then
       Timer1.Stop()
       Timer1.Enabled = False
-      For Each frm As Form In Me.OwnedForms
+      ' The dialogs are found by their Owner: Mono's ShowDialog(owner) sets it without adding the
+      ' dialog to OwnedForms.
+      For Each frm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Owner Is Me).ToList
         If Not frm.Name.ToUpper = "FRMSCELTAOPERATORE" Then
           Try
 

@@ -29,6 +29,7 @@ Namespace Janus.Windows.GridEX
         Inherits DataGridView
 
         Private mDataSource As Object
+        Private mBoundList As IList
         Private mLayout As GridEXLayout
         Private mAllowEdit As InheritableBoolean = InheritableBoolean.Default
         Private mAutomaticSort As Boolean = True
@@ -169,8 +170,16 @@ Namespace Janus.Windows.GridEX
 
         Public ReadOnly Property GroupRowFormatStyle As New GridEXFormatStyle()
 
+        ' A BindingSource given a new list (a new DataTable) changes its columns: bind again then.
+        Private Sub OnSourceListChanged(sender As Object, e As ListChangedEventArgs)
+            Dim source As BindingSource = TryCast(mDataSource, BindingSource)
+            If source IsNot Nothing AndAlso source.List IsNot mBoundList Then Rebind()
+        End Sub
+
         ' Builds the columns of the layout (or of the source when the layout has none) and binds.
         Private Sub Rebind()
+            Dim oldSource As BindingSource = TryCast(MyBase.DataSource, BindingSource)
+            If oldSource IsNot Nothing Then RemoveHandler oldSource.ListChanged, AddressOf OnSourceListChanged
             MyBase.DataSource = Nothing
             Columns.Clear()
             Dim props As PropertyDescriptorCollection = Nothing
@@ -185,6 +194,9 @@ Namespace Janus.Windows.GridEX
                     AddColumn(prop.Name, prop.Name, prop.DisplayName, 100, True)
                 Next
             End If
+            Dim source As BindingSource = TryCast(mDataSource, BindingSource)
+            mBoundList = If(source Is Nothing, Nothing, source.List)
+            If source IsNot Nothing Then AddHandler source.ListChanged, AddressOf OnSourceListChanged
             If mDataSource IsNot Nothing Then MyBase.DataSource = mDataSource
             ApplyRowHeight()
         End Sub

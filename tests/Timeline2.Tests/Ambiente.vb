@@ -99,6 +99,11 @@ Friend Module Ambiente
         Return Global.Timeline2.My.MyProject.Forms.frmMain
     End Function
 
+    ''' <summary>A key pressed on a control, raised as the control raises it to the KeyDown handlers.</summary>
+    Public Sub Premi(controllo As Control, tasto As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controllo, {New KeyEventArgs(tasto)})
+    End Sub
+
     ''' <summary>Login step: chooses the operator by name and types the password.</summary>
     Public Function Accedi(nome As String, password As String) As Action(Of Form)
         Return Sub(f)
@@ -132,9 +137,10 @@ Public Class Pilota
         mPassi.Enqueue(New KeyValuePair(Of String, Action(Of Form))(nomeForm, azione))
     End Sub
 
-    ''' <summary>Every step has run.</summary>
+    ''' <summary>Every step has run, and no dialog came that no step expected.</summary>
     Public Sub Verifica()
         Assert.True(mPassi.Count = 0, "Passi non eseguiti: " & String.Join(", ", mPassi.Select(Function(p) p.Key)))
+        Assert.DoesNotContain(Messaggi, Function(m) m.StartsWith("Finestra non attesa"))
     End Sub
 
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
