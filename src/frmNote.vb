@@ -38,6 +38,8 @@ Public Class frmNote
     Private Sub CaricaAnomalie()
         ' Carica tutte le note esistenti per tutti gli utenti collegate alla riga di produzione corrente 
 
+        ' The designer's DataMember named the dataset's table; the source is now that table itself.
+        AnomaliePerOperatore.DataMember = ""
         AnomaliePerOperatore.DataSource = appDati.GetDataByIdRiga(CStr(mRigaOrdine))
 
         ' The grid and the "no notes" label are swapped, so exactly one of them is visible.
