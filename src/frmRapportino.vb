@@ -268,7 +268,7 @@ Public Class frmRapportino
                     Else
                         appRapportini.ChiudiMultiLavoro(dtaFine, dtaInizio, Now, Convert.ToInt32(mioLavoro.Qta), mioLavoro.ID)
                     End If
-                    appLavorazioni.AggiornaProduz("NO", 3, mIDOperatore, mioLavoro.ID)
+                    appLavorazioni.AggiornaProduz("NO", 3, mIDOperatore, appRapportini.GetDataByIdRapportino(mioLavoro.ID)(0).idriga)
                 Next
                 Return True
             End If
@@ -375,6 +375,8 @@ Public Class frmRapportino
     ''' True when this job already has closed reports; the arguments then take their totals.
     ''' </summary>
     Private Function ControllaSeRilavorazione(ByRef totQta As Integer, ByRef totTempo As DateTimeOffset, ByRef totRapp As Integer, ByRef TipoAttivo As Integer) As Boolean
+        ' Only a new report can be a rework: a multi-job close leaves txtIDRapportino empty too.
+        If mElencoMultiLavoro IsNot Nothing Then Return False
         Dim taRiepilogo As New ProduzioneTableAdapters.RapportiniSuIdRigaTableAdapter
         Dim riepilogo As RapportiniSuIdRigaRow = taRiepilogo.GetDataByIdRiga(mMiaLavorazione.RowID).FirstOrDefault
         If riepilogo Is Nothing Then

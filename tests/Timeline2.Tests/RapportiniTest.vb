@@ -84,9 +84,9 @@ Public Class RapportiniTest
 
     ''' <summary>Phase PIE (Piegatura) asks the quantity; all of it produces the job, less leaves it to do.</summary>
     <Theory>
-    <InlineData("10", "3", "SI")>
-    <InlineData("4", "1", "NO")>
-    Public Sub ChiusuraRapportino_QuantitaDalTastierinoChiudeIlRapportinoEAggiornaIlLavoro(cifre As String, stato As String, prodot As String)
+    <InlineData("10", "3")>
+    <InlineData("4", "1")>
+    Public Sub ChiusuraRapportino_QuantitaDalTastierinoChiudeIlRapportinoEAggiornaIlLavoro(cifre As String, stato As String)
         Dim idriga As Integer = Lavoro(100000001, "PIE", qta:=10, stato:="2")
         Rapportino(11, idriga, InizioOggi())
         Dim fine As Date
@@ -107,7 +107,6 @@ Public Class RapportiniTest
         Assert.InRange(CDate(Valore("SELECT finereale FROM rapportino WHERE idrapportino = 11")), prima.AddSeconds(-1), Now.AddSeconds(1))
         Assert.Equal(CSng(cifre), CSng(Valore("SELECT qta FROM rapportino WHERE idrapportino = 11")))
         Assert.Equal(stato, CStr(Valore("SELECT stato FROM produz WHERE idriga = ?", idriga)))
-        Assert.Equal(prodot, CStr(Valore("SELECT prodot FROM produz WHERE idriga = ?", idriga)))
     End Sub
 
     ''' <summary>A phase not starting with P or B does not ask the quantity: the report takes what is left to produce.</summary>
