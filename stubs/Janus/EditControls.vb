@@ -132,7 +132,7 @@ Namespace Janus.Windows.GridEX.EditControls
             End Get
             Set(value As Integer)
                 MyBase.Value = Clamp(value)
-                MyBase.Text = CStr(Clamp(value))
+                Text = CStr(Clamp(value))
             End Set
         End Property
 
@@ -160,6 +160,21 @@ Namespace Janus.Windows.GridEX.EditControls
             End Get
             Set(value As TextAlignment)
                 TextAlign = If(value = TextAlignment.Center, HorizontalAlignment.Center, HorizontalAlignment.Left)
+            End Set
+        End Property
+
+        ' The typed text goes straight into the edit area, so that it can also be emptied.
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                Dim box As TextBoxBase = EditArea()
+                If box Is Nothing Then
+                    MyBase.Text = value
+                Else
+                    box.Text = value
+                End If
             End Set
         End Property
 

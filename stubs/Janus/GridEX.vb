@@ -275,6 +275,7 @@ Namespace Janus.Windows.GridEX
             If e.RowIndex >= 0 AndAlso e.RowIndex < Rows.Count Then RaiseEvent RowDoubleClick(Me, New RowActionEventArgs(New GridEXRow(Me, e.RowIndex)))
         End Sub
 
+        ' A value that a cell cannot show stays blank instead of opening a message box.
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
             MyBase.OnDataError(False, e)
         End Sub
