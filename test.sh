@@ -13,13 +13,14 @@ come_postgres dropdb --if-exists timeline_test
 come_postgres createdb -O timeline timeline_test
 PGPASSWORD=timeline psql -h localhost -U timeline -d timeline_test -v ON_ERROR_STOP=1 -q -f db/schema.sql
 
+log=$(mktemp)
 runner=$(ls ~/.nuget/packages/xunit.runner.console/*/tools/net48/xunit.console.exe | tail -n 1)
 cd tests/Timeline2.Tests/bin/Release/net48
 set +e
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" Timeline2.Tests.dll -parallel none 2>&1 | tee /tmp/timeline2-tests.log
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" Timeline2.Tests.dll -parallel none 2>&1 | tee "$log"
 rc=${PIPESTATUS[0]}
 set -e
-sommario=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/timeline2-tests.log | tail -n 1)
+sommario=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$log" | tail -n 1)
 if [ -z "$sommario" ]; then echo "0 passed, 1 failed"; exit 1; fi
 read -r totale errori falliti saltati <<<"$(echo "$sommario" | tr -dc '0-9 ' | tr -s ' ')"
 echo "$((totale - errori - falliti - saltati)) passed, $((errori + falliti)) failed"
