@@ -16,11 +16,6 @@ Namespace Janus.Windows.CalendarCombo
         Inherits DateTimePicker
 
         Private mDateFormat As DateFormat = DateFormat.Short
-        Private mDisabledBackColor As Color = Color.Empty
-        Private mDisabledForeColor As Color = Color.Empty
-        Private mBackColor As Color = Color.Empty
-        Private mForeColor As Color = Color.Empty
-        Private mApplying As Boolean
 
         Private Const WM_KEYDOWN As Integer = &H100
         Private Const WM_CHAR As Integer = &H102
@@ -58,68 +53,10 @@ Namespace Janus.Windows.CalendarCombo
         ''' <summary>When set, the date shows but neither the mouse nor the keyboard changes it.</summary>
         Public Property [ReadOnly] As Boolean
 
+        ' Kept for the designers; the picker keeps its own colours when disabled.
         Public Property DisabledBackColor As Color
-            Get
-                Return mDisabledBackColor
-            End Get
-            Set(value As Color)
-                mDisabledBackColor = value
-                ApplyColors()
-            End Set
-        End Property
 
         Public Property DisabledForeColor As Color
-            Get
-                Return mDisabledForeColor
-            End Get
-            Set(value As Color)
-                mDisabledForeColor = value
-                ApplyColors()
-            End Set
-        End Property
-
-        Public Overrides Property BackColor As Color
-            Get
-                Return MyBase.BackColor
-            End Get
-            Set(value As Color)
-                mBackColor = value
-                ApplyColors()
-            End Set
-        End Property
-
-        Public Overrides Property ForeColor As Color
-            Get
-                Return MyBase.ForeColor
-            End Get
-            Set(value As Color)
-                mForeColor = value
-                ApplyColors()
-            End Set
-        End Property
-
-        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
-            ApplyColors()
-            MyBase.OnEnabledChanged(e)
-        End Sub
-
-        Private Sub ApplyColors()
-            If mApplying Then Return
-            mApplying = True
-            Try
-                Dim back As Color = mBackColor
-                Dim fore As Color = mForeColor
-                If Not Enabled Then
-                    If Not mDisabledBackColor.IsEmpty Then back = mDisabledBackColor
-                    If Not mDisabledForeColor.IsEmpty Then fore = mDisabledForeColor
-                End If
-                MyBase.BackColor = back
-                MyBase.ForeColor = fore
-                Invalidate()
-            Finally
-                mApplying = False
-            End Try
-        End Sub
 
         Protected Overrides Sub WndProc(ByRef m As Message)
             If [ReadOnly] Then

@@ -127,6 +127,7 @@ Public Class Pilota
     Private WithEvents mTimer As New System.Windows.Forms.Timer With {.Interval = 50}
     Private mInCorso As Boolean
     Private mAttesa As Integer
+    Private ReadOnly mViste As New List(Of Form)
     Public ReadOnly Messaggi As New List(Of String)
 
     Public Sub New()
@@ -154,6 +155,7 @@ Public Class Pilota
             Dim passo As Action(Of Form) = mPassi.Dequeue.Value
             mInCorso = True
             mAttesa = 0
+            mViste.Add(aperta)
             aperta.BeginInvoke(New MethodInvoker(Sub()
                                                      mInCorso = False
                                                      passo(aperta)
@@ -171,7 +173,9 @@ Public Class Pilota
 
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Stop()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        ' The dialogs are disposed here, before their owner: Mono's finalizer of a dialog would lay
+        ' out its disposed owner again.
+        For Each f As Form In mViste.Concat(Application.OpenForms.Cast(Of Form).ToList).ToList
             f.Dispose()
         Next
     End Sub
