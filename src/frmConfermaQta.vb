@@ -34,9 +34,9 @@ Public Class frmConfermaQta
             dtaFine = Now
         End If
         mdataInizio=dtaInizio
-        ' If the start falls on a different day of the month than the end, the date and time
-        ' fields turn red and the end is reset to the start value.
-        If dtaInizio.Day <> dtaFine.Value.Day Then
+        ' If the start falls on a different day than the end, the date and time fields turn red
+        ' and the end is reset to the start value.
+        If dtaInizio.Date <> dtaFine.Value.Date Then
             cmbData.BackColor = Color.Red
             intOre.BackColor = Color.Red
             intMinuti.BackColor = Color.Red
@@ -48,12 +48,13 @@ Public Class frmConfermaQta
         ' minutes within 0 to 59.
         intOre.Maximum = 23
         intMinuti.Maximum = 59
-        intSecondi.Minimum = dtaInizio.Second
-        ' Hours and minutes each take the larger of end and start separately. For example, end
-        ' 10:05 and start 09:40 give 10:40.
-        intOre.Value = Math.Max(dtaFine.Value.Hour, dtaInizio.Hour)
-        intMinuti.Value = Math.Max(dtaFine.Value.Minute, dtaInizio.Minute)
-        intSecondi.Value = Math.Max(dtaFine.Value.Second, dtaInizio.Second)
+        intSecondi.Minimum = 0
+        ' The fields show the later of end and start. For example, end 10:05 and start 09:40
+        ' give 10:05.
+        Dim dtaProposta As Date = If(dtaFine.Value > dtaInizio, dtaFine.Value, dtaInizio)
+        intOre.Value = dtaProposta.Hour
+        intMinuti.Value = dtaProposta.Minute
+        intSecondi.Value = dtaProposta.Second
         mQuantita = decQuantita
         txtQuantita.Text = mQuantita
         ' objApp is late-bound, so a target without Text or selection members fails only at run

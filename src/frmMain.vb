@@ -125,6 +125,7 @@ Public Class frmMain
           Me.txtCodiceRiga.Text = ""
           Call VisualizzaRapportiniApertiPersonali(True)
         End If
+        fmrRap.Dispose()
       End If
     Catch ex As Exception
       MsgBox("Errore nella creazione della lavorazione selezionata." & vbNewLine & Err.Description)

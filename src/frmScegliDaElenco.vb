@@ -95,6 +95,7 @@ Public Class frmScegliDaElenco
             Me.Close()
 
         End If
+        conf.Dispose()
     End Sub
 
 

@@ -132,6 +132,30 @@ Public Class RapportiniTest
         Assert.Equal("3", CStr(Valore("SELECT stato FROM produz WHERE idriga = ?", idriga)))
     End Sub
 
+    ''' <summary>The quantity dialog proposes the later of end and start as one time: 10:05 after 09:40, not 10:40.</summary>
+    <Fact>
+    Public Sub ChiusuraRapportino_ProponeLaPiuTardaTraFineEInizio()
+        Dim fine As Date = Today.AddHours(10).AddMinutes(5)
+        ConInterfaccia(Sub(p)
+                           Using d As New frmConfermaQta(10, 0, False, fine, fine.AddMinutes(-25), False)
+                               Assert.Equal(fine, FineMostrata(d))
+                           End Using
+                           Using d As New frmConfermaQta(10, 0, False, fine.AddMinutes(-25), fine, False)
+                               Assert.Equal(fine, FineMostrata(d))
+                           End Using
+                       End Sub)
+    End Sub
+
+    ''' <summary>A report row added through the adapter's Update keeps its type.</summary>
+    <Fact>
+    Public Sub Rapportino_UpdateScriveIlTipo()
+        Dim tabella As New Produzione.RapportinoDataTable
+        tabella.AddRapportinoRow(11, Lavoro(100000001, "TAG"), 1, 1, Now, Now, Now, 3, 1)
+        Dim adattatore As New ProduzioneTableAdapters.RapportinoTableAdapter
+        adattatore.Update(tabella)
+        Assert.Equal(1, CInt(Valore("SELECT tipo FROM rapportino WHERE idrapportino = 11")))
+    End Sub
+
     <Fact>
     Public Sub ChiusuraRapportino_QuantitaNonNumericaRifiutata()
         Dim messaggi As List(Of String) = ChiusuraRifiutata(Sub(d) d.txtQuantita.Text = "abc")
