@@ -67,8 +67,8 @@ Public Class frmMain
 	Private Sub AvviaLogin()
 		GridEX1.Visible = False
 		bTuttiIRapportini = False
-		Dim tag As New ProduzioneTableAdapters.RapportinoTableAdapter
-		appRapportini = tag.GetData
+		Dim taRapportini As New ProduzioneTableAdapters.RapportinoTableAdapter
+		appRapportini = taRapportini.GetData
 		Call ScegliOperatore()
 	End Sub
 

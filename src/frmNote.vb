@@ -60,7 +60,7 @@ Public Class frmNote
 
     Private Sub txtCodiceRiga_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCodiceRiga.KeyDown
         Try
-            If e.KeyValue = 13 Then
+            If e.KeyValue = Keys.Enter Then
                 ' mRigaOrdine is assigned only if the barcode lookup and CInt both succeed. On
                 ' failure the previous row and its notes stay loaded.
                 mRigaOrdine = CInt(frmMain.RitornaRigaOrdineDaCodiceABarre(txtCodiceRiga.Text))
@@ -78,10 +78,10 @@ Public Class frmNote
         cmbTipoAnomalia.DroppedDown = True
     End Sub
 
-    Private Sub MultiColumnCombo1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoAnomalia.ValueChanged
+    Private Sub cmbTipoAnomalia_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoAnomalia.ValueChanged
 
         ' quando viene cambiato il tipo anomalia rimuovi le anomalie associate al tipo precedente
-        Me.ElencoAnomalie.DataSource = appTabelle.GetAnomalie(CStr(Me.cmbTipoAnomalia.Value & "%"))
+        Me.ElencoAnomalie.DataSource = appTabelle.GetAnomalie(Me.cmbTipoAnomalia.Value & "%")
 
     End Sub
 

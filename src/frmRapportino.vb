@@ -120,12 +120,11 @@ Public Class frmRapportino
             mQuantitaDaProdurre = CDec(appLavorazione("QTA"))
             mDescrizioneArticolo = CStr(appLavorazione("DESART"))
             Dim strL As String
-            strL = CStr(appLavorazione("FASE"))
             mFase = CStr(appLavorazione("FASE"))
             ' The phase code is looked up in table "LAV", and a missing description becomes an
             ' empty string.
             strL = (From x As TabelleRow In TaT.GetData("LAV")
-                   Where x.codice = strL
+                   Where x.codice = mFase
                        Select x.descrizione).FirstOrDefault
 
             If strL Is Nothing Then
@@ -169,7 +168,7 @@ Public Class frmRapportino
 
                 ' lblMacchina.Tag and txtTipo must already hold integers. The constructor sets the
                 ' Tag and CaricaLavorazione sets the Tipo to "0".
-                Dim App As Integer = appRapportini.Aggiungi(mIDRapportino, mMiaLavorazione.RowID, mIDOperatore, CInt(lblMacchina.Tag), dtaDa.Value, Nothing, Nothing, Nothing, CInt(Me.txtTipo.Text))
+                appRapportini.Aggiungi(mIDRapportino, mMiaLavorazione.RowID, mIDOperatore, CInt(lblMacchina.Tag), dtaDa.Value, Nothing, Nothing, Nothing, CInt(Me.txtTipo.Text))
                 appLavorazioni.AggiornaProduz("NO", 2, mIDOperatore, mMiaLavorazione.RowID)
 
                 Return True
@@ -300,13 +299,13 @@ Public Class frmRapportino
     Private Sub frmRapportino_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'mando subito a video il form di rilavorazione
         If Me.txtIDRapportino.Text = "" Then
-            Dim intIDRiga As Integer
-            Dim dtaData As DateTimeOffset
-            Dim intIDOperatore As Integer
-            Dim intMacchina As Integer
-            If ControllaSeRilavorazione(intIDRiga, dtaData, intIDOperatore, intMacchina) Then
+            Dim totQta As Integer
+            Dim totTempo As DateTimeOffset
+            Dim totRapp As Integer
+            Dim intTipoAttivo As Integer
+            If ControllaSeRilavorazione(totQta, totTempo, totRapp, intTipoAttivo) Then
                 Dim frmRila As New frmRilavorazione
-                Me.txtTipo.Text = CStr(frmRila.ChiediRilavorazione(intIDRiga, dtaData, intIDOperatore, intMacchina, mMiaLavorazione.Lavorazione))
+                Me.txtTipo.Text = CStr(frmRila.ChiediRilavorazione(totQta, totTempo, totRapp, intTipoAttivo, mMiaLavorazione.Lavorazione))
                 'TIPO 2 = MANCATA RILAVORAZIONE
                 If CInt(Me.txtTipo.Text) = 2 Then
                     Me.Close()
@@ -390,9 +389,7 @@ Public Class frmRapportino
     End Function
 
     Private Function QuantitaProdotta(ByVal intIDRiga As Integer) As Decimal
-        Dim decTotaleProdotto As Decimal
-        decTotaleProdotto = CDec(appRapportini.QuantitaLavorataPerRiga(intIDRiga))
-        Return decTotaleProdotto
+        Return CDec(appRapportini.QuantitaLavorataPerRiga(intIDRiga))
     End Function
 
     Private Sub sommaDati(ByRef dati As DataRow, ByRef decQta As Decimal)
@@ -424,8 +421,8 @@ Public Class frmRapportino
             Return False
         End If
 
-        Dim rai As New frmRichiestaConferma(mDataRapportino)
-        If rai.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim frmRichiesta As New frmRichiestaConferma(mDataRapportino)
+        If frmRichiesta.ShowDialog() = Windows.Forms.DialogResult.OK Then
             'MULTI LAVORO
             Me.BackColor = Color.LightSalmon
             CaricaRapportino(mDataRapportino)
@@ -450,7 +447,7 @@ Public Class frmRapportino
         Me.txtCodiceCliente.Text = mMiaLavorazione.CodiceCliente
         Me.txtDesCliente.Text = mMiaLavorazione.RagioneSocialeCliente
         Me.txtLavorazione.Text = mMiaLavorazione.Lavorazione
-        Me.txtTipo.Text = CStr(0)
+        Me.txtTipo.Text = "0"
 
     End Sub
     Private Sub CaricaRapportino(ByRef mDataRapportino As Produzione.RapportinoDataTable)
@@ -535,8 +532,8 @@ Public Class frmRapportino
 
     Private Sub OK_Button_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles OK_Button.KeyPress
         ' The Enter character is swallowed on this button.
-        If e.KeyChar = Chr(13) Then
-            e.KeyChar = Chr(0)
+        If e.KeyChar = ControlChars.Cr Then
+            e.KeyChar = ControlChars.NullChar
             e.Handled = True
         End If
     End Sub

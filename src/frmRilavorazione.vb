@@ -1,7 +1,7 @@
 Public Class frmRilavorazione
 
     Dim strTesto As String
-    Dim intRisposta As String
+    Dim intRisposta As Integer
 
     Public Function ChiediRilavorazione(ByVal totQta As Integer, ByVal totTempo As DateTimeOffset, ByVal totRapp As Integer, ByVal TipoAttivo As Integer, ByVal strTipoLavorazione As String) As Integer
 
@@ -19,9 +19,8 @@ Public Class frmRilavorazione
         ' Load shows strTesto during ShowDialog, so the text must be set before this.
         Me.ShowDialog()
 
-        ' 0 continue, 1 rework, 2 cancel; closing without a button leaves it empty, which converts
-        ' to 0.
-        ChiediRilavorazione = CInt(intRisposta)
+        ' 0 continue, 1 rework, 2 cancel; closing without a button leaves it 0.
+        ChiediRilavorazione = intRisposta
 
     End Function
 

@@ -3,8 +3,6 @@ Option Strict Off
 
 Imports Janus.Windows
 Imports System.Math
-Imports Timeline2.LiteBusinessObject
-Imports System.Web
 Imports System.Drawing.Point
 
 
